@@ -1,0 +1,66 @@
+Partial Class FormMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents picComp As System.Windows.Forms.PictureBox
+    Friend WithEvents cboCompDatumTertiary As System.Windows.Forms.ComboBox
+    Friend WithEvents cboCompDatumSecondary As System.Windows.Forms.ComboBox
+    Friend WithEvents cboCompDatumPrimary As System.Windows.Forms.ComboBox
+    Friend WithEvents cboCompDatumModifierTertiary As System.Windows.Forms.ComboBox
+    Friend WithEvents cboCompDatumModifierSecondary As System.Windows.Forms.ComboBox
+    Friend WithEvents cboCompDatumModifierPrimary As System.Windows.Forms.ComboBox
+    Friend WithEvents btnCompCreateFCF As System.Windows.Forms.Button
+    Friend WithEvents picFeatureControlFrame As System.Windows.Forms.PictureBox
+    Friend WithEvents picPerUnit As System.Windows.Forms.PictureBox
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents chkPerUnitFreeStatePerUnit As System.Windows.Forms.CheckBox
+    Friend WithEvents chkPerUnitDiameter As System.Windows.Forms.CheckBox
+    Friend WithEvents txtPerUnitUnit As System.Windows.Forms.TextBox
+    Friend WithEvents txtPerUnitPer As System.Windows.Forms.TextBox
+    Friend WithEvents chkPerUnitSquare As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents txtPerUnitPrimary As System.Windows.Forms.TextBox
+    Friend WithEvents chkPerUnitFreeStatePrimary As System.Windows.Forms.CheckBox
+    Friend WithEvents btnPerUnitCreateFCF As System.Windows.Forms.Button
+    Friend WithEvents cboPerUnitSymbol As System.Windows.Forms.ComboBox
+    Friend WithEvents chkBoxCharacters As System.Windows.Forms.CheckBox
+    Friend WithEvents gbxSurfaceFinish As System.Windows.Forms.GroupBox
+    Friend WithEvents picSFImage As System.Windows.Forms.PictureBox
+    Friend WithEvents gbxJIS As System.Windows.Forms.GroupBox
+    Friend WithEvents btnASMESurfaceFinish As System.Windows.Forms.Button
+    Friend WithEvents picSurfaceFinish As System.Windows.Forms.PictureBox
+    Friend WithEvents btnJISSurfaceFinish As System.Windows.Forms.Button
+    Friend WithEvents cboJIS As System.Windows.Forms.ComboBox
+    Friend WithEvents txtSFMin As System.Windows.Forms.TextBox
+    Friend WithEvents txtSFAllowance As System.Windows.Forms.TextBox
+    Friend WithEvents txtSFSpacing As System.Windows.Forms.TextBox
+    Friend WithEvents txtSFCutoff As System.Windows.Forms.TextBox
+    Friend WithEvents txtSFWaviness As System.Windows.Forms.TextBox
+    Friend WithEvents cboSF As System.Windows.Forms.ComboBox
+    Friend WithEvents picJIS As System.Windows.Forms.PictureBox
+    Friend WithEvents picWeldImage As System.Windows.Forms.PictureBox
+    Friend WithEvents picWeld As System.Windows.Forms.PictureBox
+    Friend WithEvents txtWeldBL As System.Windows.Forms.TextBox
+    Friend WithEvents txtWeldBM As System.Windows.Forms.TextBox
+    Friend WithEvents txtWeldBR As System.Windows.Forms.TextBox
+    Friend WithEvents txtWeldTR As System.Windows.Forms.TextBox
+    Friend WithEvents txtWeldTM As System.Windows.Forms.TextBox
+    Friend WithEvents txtWeldTL As System.Windows.Forms.TextBox
+    Friend WithEvents cboWeld As System.Windows.Forms.ComboBox
+    Friend WithEvents cboWeldModBot As System.Windows.Forms.ComboBox
+    Friend WithEvents cboWeldModTop As System.Windows.Forms.ComboBox
+    Friend WithEvents btnCreateWeld As System.Windows.Forms.Button
+    Friend WithEvents txtSFMax As System.Windows.Forms.TextBox
+    Friend WithEvents txtWeldProcess As System.Windows.Forms.TextBox
+    Friend WithEvents rbtRightUp As System.Windows.Forms.RadioButton
+    Friend WithEvents rbtRightDown As System.Windows.Forms.RadioButton
+    Friend WithEvents chkWeldFlag As System.Windows.Forms.CheckBox
+    Friend WithEvents chkWeldAllAround As System.Windows.Forms.CheckBox
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents FIleToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FontTableToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+
+End Class
