@@ -18,8 +18,8 @@ Partial Public Class FormMain
             Call SendMessage(HWND_BROADCAST, WM_FONTCHANGE, 0, 0)
             pfc.AddFontFile(Path.Combine(Path.GetDirectoryName(FontPath), Path.GetFileName(FontPath)))
             ' Loading the same file into a private collection checks that the family inside it
-            ' really carries the expected name.
-            If pfc.Families(0).Name <> FontName Then
+            ' really carries the expected name; the collection holds every font loaded so far.
+            If Not Array.Exists(pfc.Families, Function(family) family.Name = FontName) Then
                 MsgBox("The font: " & FontName & " could not be installed. It is required to run this program." & vbCrLf &
                           "Restart the program to try again, or try manually installing the font.", MsgBoxStyle.Exclamation, "Font Installation Alert")
             End If
@@ -99,6 +99,8 @@ PROC_ERR:
         Dim tpg As TabPage
         Dim i As Integer
 
+        ' Mono paints the picture boxes before the first Activated, so the bitmaps are made here.
+        Call FormMain_Activated(Me, EventArgs.Empty)
         Call ClearPictureBox(picComp)
         Call ClearPictureBox(picPerUnit)
         mColSymbols = New Collection
@@ -506,17 +508,17 @@ PROC_ERR:
     End Sub
 
     Private Sub B1_Click(sender As Object, e As EventArgs) _
-         Handles B43.Click, B52.Click, B51.Click, B50.Click, B49.Click, B48.Click, B47.Click, B46.Click, B45.Click, B44.Click,
-                   B89.Click, B88.Click, B87.Click, B86.Click, B85.Click, B84.Click, B83.Click, B82.Click, B78.Click, B80.Click,
-                   B69.Click, B68.Click, B67.Click, B66.Click, B65.Click, B64.Click, B63.Click, B62.Click, B61.Click, B60.Click,
-                   B59.Click, B58.Click, B57.Click, B56.Click, B55.Click, B54.Click, B53.Click, B103.Click, B102.Click, B101.Click,
-                   B100.Click, B99.Click, B98.Click, B97.Click, B96.Click, B95.Click, B94.Click, B93.Click, B92.Click, B91.Click,
-                   B90.Click, B109.Click, B108.Click, B107.Click, B106.Click, B105.Click, B104.Click, B33.Click, B32.Click, B31.Click,
-                   B30.Click, B29.Click, B41.Click, B35.Click, B34.Click, B42.Click, B40.Click, B39.Click, B38.Click, B37.Click,
-                   B36.Click, B76.Click, B75.Click, B74.Click, B28.Click, B27.Click, B26.Click, B24.Click, B25.Click, B23.Click,
-                   B22.Click, B21.Click, B20.Click, B19.Click, B18.Click, B17.Click, B16.Click, B15.Click, B79.Click, B81.Click,
-                   B73.Click, B72.Click, B71.Click, B70.Click, B14.Click, B13.Click, B12.Click, B10.Click, B11.Click, B9.Click,
-                   B8.Click, B7.Click, B6.Click, B5.Click, B4.Click, B3.Click, B2.Click, B1.Click, B77.Click
+         Handles GridButton43.Click, GridButton52.Click, GridButton51.Click, GridButton50.Click, GridButton49.Click, GridButton48.Click, GridButton47.Click, GridButton46.Click, GridButton45.Click, GridButton44.Click,
+                   GridButton89.Click, GridButton88.Click, GridButton87.Click, GridButton86.Click, GridButton85.Click, GridButton84.Click, GridButton83.Click, Button82.Click, Button78.Click, Button80.Click,
+                   Button69.Click, Button68.Click, Button67.Click, Button66.Click, Button65.Click, Button64.Click, Button63.Click, Button62.Click, Button61.Click, Button60.Click,
+                   Button59.Click, Button58.Click, Button57.Click, Button56.Click, Button55.Click, Button54.Click, Button53.Click, Button103.Click, Button102.Click, Button101.Click,
+                   Button100.Click, Button99.Click, Button98.Click, Button97.Click, Button96.Click, Button95.Click, Button94.Click, Button93.Click, Button92.Click, Button91.Click,
+                   Button90.Click, Button109.Click, Button108.Click, Button107.Click, Button106.Click, Button105.Click, Button104.Click, Button33.Click, Button32.Click, Button31.Click,
+                   Button30.Click, Button29.Click, Button41.Click, Button35.Click, Button34.Click, Button42.Click, Button40.Click, Button39.Click, Button38.Click, Button37.Click,
+                   Button36.Click, Button76.Click, Button75.Click, Button74.Click, Button28.Click, Button27.Click, Button26.Click, Button24.Click, Button25.Click, Button23.Click,
+                   Button22.Click, Button21.Click, Button20.Click, Button19.Click, Button18.Click, Button17.Click, Button16.Click, Button15.Click, Button79.Click, Button81.Click,
+                   Button73.Click, Button72.Click, Button71.Click, Button70.Click, Button14.Click, Button13.Click, Button12.Click, Button10.Click, Button11.Click, Button9.Click,
+                   Button8.Click, Button7.Click, Button6.Click, Button5.Click, Button4.Click, Button3.Click, Button2.Click, Button1.Click, Button77.Click
         Dim i As Integer
         Dim s As String
 

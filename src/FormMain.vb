@@ -44,6 +44,8 @@ Partial Public Class FormMain
     Private mBmpFCFBitmap As Bitmap
     Private mgFCFBitmap As Graphics
     Private mKeySent As Boolean
+    'Set once the first activation has created the off-screen bitmaps
+    Private _stateFlag As Boolean
     ''' <summary>
     ''' A message sent to this handle goes to every top-level window on the desktop. SendMessage
     ''' waits until each window has handled it, so a window that has stopped responding can stall

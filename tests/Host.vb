@@ -1,0 +1,54 @@
+Imports System.Threading
+
+''' <summary>
+''' Runs a test on a thread of its own with a shown FormMain, as the program's start shows it, and
+''' answers the modal dialogs that a test opens.
+''' </summary>
+Friend Module Host
+
+    Sub WithForm(test As Action(Of FormMain))
+        Dim failure As Exception = Nothing
+        ' The program finds its fonts beside the running exe, which under dotnet test is the test
+        ' host's, so they are put there as an install would.
+        For Each font In {"Y14.5-2018.ttf", "WeldSymbols.ttf"}
+            IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, font), IO.Path.Combine(Application.StartupPath, font), True)
+        Next
+        Dim ui As New Thread(
+            Sub()
+                Dim form As New FormMain()
+                Try
+                    form.Show()
+                    Application.DoEvents()
+                    test(form)
+                Catch ex As Exception
+                    failure = ex
+                Finally
+                    form.Dispose()
+                End Try
+            End Sub)
+        ui.SetApartmentState(ApartmentState.STA)
+        ui.Start()
+        ui.Join()
+        If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
+    End Sub
+
+    ''' <summary>Runs answer on the first open form whose type name is typeName, once it shows.</summary>
+    Sub WhenShown(typeName As String, answer As Action(Of Form))
+        Dim timer As New System.Windows.Forms.Timer With {.Interval = 100}
+        AddHandler timer.Tick,
+            Sub()
+                For Each open As Form In Application.OpenForms
+                    If open.GetType().Name = typeName AndAlso open.Visible Then
+                        timer.Stop()
+                        answer(open)
+                        Exit For
+                    End If
+                Next
+            End Sub
+        timer.Start()
+    End Sub
+
+    Function CallPrivate(target As Object, name As String, ParamArray args() As Object) As Object
+        Return target.GetType().GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, args)
+    End Function
+End Module
