@@ -43,7 +43,8 @@ Partial Public Class FormMain
         pic.Refresh()
 
         Dim iData As IDataObject = Clipboard.GetDataObject()
-        Dim iFormats() As String = iData.GetFormats
+        ' Mono returns no data object for an empty clipboard.
+        Dim iFormats() As String = iData?.GetFormats
 
         ' The clipboard is emptied first so only the new image remains on it.
         Clipboard.Clear()

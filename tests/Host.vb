@@ -52,3 +52,18 @@ Friend Module Host
         Return target.GetType().GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, args)
     End Function
 End Module
+
+Friend Module Clip
+    Function ClipboardPng() As Bitmap
+        Return New Bitmap(CType(Clipboard.GetData("PNG"), IO.Stream))
+    End Function
+
+    Function HasInk(image As Bitmap) As Boolean
+        For x = 0 To image.Width - 1
+            For y = 0 To image.Height - 1
+                If image.GetPixel(x, y).A > 0 AndAlso image.GetPixel(x, y).GetBrightness() < 0.5 Then Return True
+            Next
+        Next
+        Return False
+    End Function
+End Module
