@@ -563,6 +563,7 @@ Partial Public Class FormMain
         Me.tpgPerUnit.Controls.Add(Me.GroupBox2)
         Me.tpgPerUnit.Controls.Add(Me.btnPerUnitCreateFCF)
         Me.tpgPerUnit.Controls.Add(Me.picPerUnit)
+        Me.tpgPerUnit.AutoScroll = True
         Me.tpgPerUnit.Name = "tpgPerUnit"
         Me.tpgPerUnit.Text = "Per Unit"
         '
@@ -2023,7 +2024,7 @@ Partial Public Class FormMain
         '
         Me.picPerUnit.Location = New System.Drawing.Point(12, 166)
         Me.picPerUnit.Name = "picPerUnit"
-        Me.picPerUnit.Size = New System.Drawing.Size(1080, 220)
+        Me.picPerUnit.Size = New System.Drawing.Size(1400, 220)
         '
         'gbxSurfaceFinish
         '

@@ -58,12 +58,21 @@ Friend Module Clip
         Return New Bitmap(CType(Clipboard.GetData("PNG"), IO.Stream))
     End Function
 
-    Function HasInk(image As Bitmap) As Boolean
+    Function ClipboardBytes(format As String) As Byte()
+        Return CType(Clipboard.GetData(format), IO.MemoryStream).ToArray()
+    End Function
+
+    Function HasInk(image As Bitmap, Optional ink As Func(Of Color, Boolean) = Nothing) As Boolean
         For x = 0 To image.Width - 1
             For y = 0 To image.Height - 1
-                If image.GetPixel(x, y).A > 0 AndAlso image.GetPixel(x, y).GetBrightness() < 0.5 Then Return True
+                Dim pixel = image.GetPixel(x, y)
+                If pixel.A > 0 AndAlso If(ink Is Nothing, pixel.GetBrightness() < 0.5, ink(pixel)) Then Return True
             Next
         Next
         Return False
     End Function
+
+    Sub Click(check As CheckBox)
+        CallPrivate(check, "OnClick", EventArgs.Empty)
+    End Sub
 End Module
