@@ -44,7 +44,7 @@ Partial Public Class FormMain
     Private mBmpFCFBitmap As Bitmap
     Private mgFCFBitmap As Graphics
     Private mKeySent As Boolean
-    'Set once the first activation has created the off-screen bitmaps
+    'Set once the off-screen bitmaps have been created
     Private _stateFlag As Boolean
     ''' <summary>
     ''' A message sent to this handle goes to every top-level window on the desktop. SendMessage
