@@ -462,7 +462,7 @@ PROC_ERR:
 
         Dim b As New SolidBrush(txtFeatureControlFrame.ForeColor)
 
-        ClearBitMap(mBmpWeldBitmap)
+        ClearBitMap(mBmpFCFBitmap)
         ' The clipboard is cleared before the branch, so if neither radio button is checked it
         ' ends up empty.
         Clipboard.Clear()

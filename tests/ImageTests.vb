@@ -142,6 +142,13 @@ Public Class ImageTests
                 Next
                 Assert.Equal(drawn.Count, drawn.Select(Function(png) Convert.ToBase64String(png)).Distinct().Count())
                 Assert.True(ClipboardPng().Height <= form.picWeld.Height)
+
+                ' Creating a frame afterwards leaves the welding picture's cached image drawn.
+                form.TabControlMain.SelectedTab = form.tpgFeatureControlFrame
+                form.txtFCFTolerance.Text = "0.1"
+                form.btnCreateFCF.PerformClick()
+                Assert.NotEqual("", form.txtFeatureControlFrame.Text)
+                Assert.True(HasInk(form.GetType().GetField("mBmpWeldBitmap", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(form)))
             End Sub)
     End Sub
 
