@@ -74,7 +74,7 @@ PROC_ERR:
 
     Private Sub ClearBitMap(ByRef Bmp As Bitmap)
         Using g = Graphics.FromImage(Bmp)
-            g.FillRectangle(New SolidBrush(Color.White), New Rectangle(0, 0, Bmp.Width, Bmp.Height))
+            g.FillRectangle(Brushes.White, New Rectangle(0, 0, Bmp.Width, Bmp.Height))
         End Using
     End Sub
 
@@ -86,11 +86,15 @@ PROC_ERR:
         Dim g As Graphics = PicBox.CreateGraphics
         Dim bx As New Bitmap(PicBox.Width, PicBox.Height)
         Dim b As New SolidBrush(Color.Black)
+        Dim oldImage As Image = PicBox.Image
         PicBox.Image = Nothing
+        oldImage?.Dispose()
         Using gb = Graphics.FromImage(bx)
-            gb.FillRectangle(New SolidBrush(Color.White), New Rectangle(0, 0, PicBox.Width, PicBox.Height))
+            gb.FillRectangle(Brushes.White, New Rectangle(0, 0, PicBox.Width, PicBox.Height))
         End Using
         PicBox.Image = bx
+        b.Dispose()
+        g.Dispose()
     End Sub
 
     Private Sub FormMain_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -458,7 +462,7 @@ PROC_ERR:
 
         g = mgFCFBitmap
         ' With empty text, the clipboard and bitmap are left untouched.
-        If txtFeatureControlFrame.Text.Length = 0 Then Exit Sub
+        If txtFeatureControlFrame.Text.Length = 0 Then fontFCF.Dispose() : Exit Sub
 
         Dim b As New SolidBrush(txtFeatureControlFrame.ForeColor)
 
@@ -471,6 +475,7 @@ PROC_ERR:
             ClearPictureBox(picFeatureControlFrame)
             picFeatureControlFrame.Refresh()
             Call ClearBitMap(mBmpFCFBitmap)
+            mgFCFBitmap.Dispose()
             mgFCFBitmap = Graphics.FromImage(mBmpFCFBitmap)
             g = mgFCFBitmap
             g.DrawString(txtFeatureControlFrame.Text, fontFCF, b, 0, 0)
@@ -483,6 +488,8 @@ PROC_ERR:
             Clipboard.SetText(txtFeatureControlFrame.Text)
             Status("Characters map copied to clipboard")
         End If
+        fontFCF.Dispose()
+        b.Dispose()
 
         Exit Sub
 

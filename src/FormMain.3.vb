@@ -53,6 +53,8 @@ Partial Public Class FormMain
 
         FCFHeight = FCFHeight + g.MeasureString(BoxString1, FCFString).Height
         CopyBitmapToClipboard(picPerUnit, FCFWidth, FCFHeight)
+        FCFString.Dispose()
+        FCFBrush.Dispose()
         Exit Sub
 ErrHandler:
         ' Any run-time error ends the procedure with this message before the clipboard copy is
@@ -106,7 +108,7 @@ ErrHandler:
                 ' Only buttons named B followed by a digit are rewritten.
                 If ctl.Name Like "B#*" Then
                     If ctl.Text.Substring(0, 1) = "&" Then
-                        ctl.Text = "&" & IIf(chkBoxCharacters.Checked, BoxString(ctl.Text.Substring(0, 1)), ctl.Text.Substring(0, 1))
+                        ctl.Text = "&" & IIf(chkBoxCharacters.Checked, BoxString(ctl.Text.Substring(1, 1)), ctl.Text.Substring(1, 1))
 
                     ElseIf ctl.AccessibleName = "Skip" Then
                     ElseIf ctl.AccessibleName = "Geometric" Then
@@ -169,6 +171,8 @@ ErrHandler:
         sfcFinishHeight = g.MeasureString(jstring, SfcFinish).Height
 
         CopyBitmapToClipboard(picJIS, sfcFinishWidth, sfcFinishHeight)
+        SfcFinish.Dispose()
+        sfcFinishBrush.Dispose()
 
         Exit Sub
 ErrHandler:
@@ -269,6 +273,9 @@ ErrHandler:
 
         ' Uses the picture box's full height, not a measured one.
         CopyBitmapToClipboard(picSurfaceFinish, sfcFinishWidth, picSurfaceFinish.Height)
+        SfcFinishText.Dispose()
+        SfcFinishSymbol.Dispose()
+        sfcFinishBrush.Dispose()
 
         Exit Sub
 ErrHandler:
@@ -453,6 +460,9 @@ ErrHandler:
         ' Matches the 30-pixel left margin set before drawing.
         WeldWidth = WeldWidth + 30
         CopyBitmapToClipboard(picWeld, WeldWidth, ImageHeight)
+        FinishTextComment.Dispose()
+        FinishTextSymbol.Dispose()
+        WeldBrush.Dispose()
         Exit Sub
 ErrHandler:
         MsgBox("Error " & Err.Number & " (" & Err.Description & ") in procedure btnCreateWeld_Click of Form FormMain")

@@ -54,6 +54,7 @@ Partial Public Class FormMain
             myBMP.MakeTransparent()
             Dim strm As New MemoryStream()
             myBMP.Save(strm, ImageFormat.Png)
+            myBMP.Dispose()
             Dim dao As New DataObject()
             ' Passing False for autoConvert stores the stream only under the named format, so only
             ' programs that read "PNG" can paste it.
@@ -64,6 +65,7 @@ Partial Public Class FormMain
             myBMP.MakeTransparent()
             Dim strm As New MemoryStream()
             myBMP.Save(strm, ImageFormat.Tiff)
+            myBMP.Dispose()
             Dim dao As New DataObject()
             dao.SetData("TIFF", False, strm)
             Clipboard.SetDataObject(dao, False)
@@ -71,7 +73,7 @@ Partial Public Class FormMain
             Clipboard.SetDataObject(myBMP)
         End If
 
-        Status(IIf(CopyAsPngToolStripMenuItem.Checked, "PNG ", "BIT MAP") & " image copied to clipboard.")
+        Status(IIf(CopyAsPngToolStripMenuItem.Checked, "PNG ", IIf(CopyBMPAsTIFFToolStripMenuItem.Checked, "TIFF", "BIT MAP")) & " image copied to clipboard.")
 
         On Error GoTo 0
         Exit Sub
@@ -148,13 +150,17 @@ err_Renamed:
 
     Private Sub cboWeld_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboWeld.DropDown
         'Important! Makes sure the font size of the combobox and dropped down list are always the same.
+        Dim oldFont As Font = cboWeld.Font
         cboWeld.Font = New System.Drawing.Font("WeldSymbols", 18)
+        oldFont.Dispose()
     End Sub
 
     Private Sub cboWeld_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboWeld.DropDownClosed
         'Important! Makes sure the font size of the combobox and dropped down list are always the same.
         'Restore the operation font size afterwards.
+        Dim oldFont As Font = cboWeld.Font
         cboWeld.Font = New System.Drawing.Font("WeldSymbols", 39.75)
+        oldFont.Dispose()
     End Sub
 
     Private Sub ForeColorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ForeColorToolStripMenuItem.Click

@@ -49,6 +49,8 @@ Partial Public Class FormMain
         'Exit if too few tolerances defined
         If lTolCnt < 2 Then
             MsgBox("At least two tolerances must be defined")
+            mFont.Dispose()
+            fColorBrush.Dispose()
 
             Exit Sub
 
@@ -173,6 +175,8 @@ Partial Public Class FormMain
         iHeight = PTop + gGraphicsObject.MeasureString(sSymbol, mFont).Height
 
         CopyBitmapToClipboard(picComp, iWidth, iHeight)
+        mFont.Dispose()
+        fColorBrush.Dispose()
 
         Exit Sub
 ProcError:

@@ -17,6 +17,10 @@ Module modStandard
 
         If Len(Text) = 0 Then
             SFBoxString = ""
+            grBitmap.Dispose()
+            B.Dispose()
+            fmNormal.Dispose()
+            FR.Dispose()
             Exit Function
         End If
         ' References use the same bold 24-point font as the characters measured below.
@@ -48,6 +52,10 @@ Module modStandard
                     End If
             End Select
         Next I
+        grBitmap.Dispose()
+        B.Dispose()
+        fmNormal.Dispose()
+        FR.Dispose()
 
         SFBoxString = ST
     End Function
