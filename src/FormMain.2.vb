@@ -37,7 +37,7 @@ Partial Public Class FormMain
 
         ' Activated fires every time the form regains focus. The flag makes the off-screen bitmaps
         ' get created only once, at their first-activation sizes.
-        If _stateFlag = False Then
+        If mBitmapsCreated = False Then
             mBmpCompBitmap = New Bitmap(picComp.Width, picComp.Height, picComp.CreateGraphics)
             mgCompBitmap = Graphics.FromImage(mBmpCompBitmap)
             ClearBitMap(mBmpCompBitmap)
@@ -65,7 +65,7 @@ Partial Public Class FormMain
             mgFCFBitmap = Graphics.FromImage(mBmpFCFBitmap)
             ClearBitMap(mBmpFCFBitmap)
         End If
-        _stateFlag = True
+        mBitmapsCreated = True
         Exit Sub
 
 PROC_ERR:

@@ -9,8 +9,8 @@ Partial Public Class FormMain
 
     Private Sub btnPerUnitCreateFCF_Click(sender As System.Object, e As System.EventArgs) Handles btnPerUnitCreateFCF.Click
         On Error GoTo ErrHandler
-        Dim BoxString1 As String
-        Dim FCFString As New System.Drawing.Font("Y14.5-2018", 64, _
+        Dim RowString As String
+        Dim FCFFont As New System.Drawing.Font("Y14.5-2018", 64, _
           System.Drawing.FontStyle.Regular)
         Dim FCFBrush As New System.Drawing.SolidBrush(Me.txtFeatureControlFrame.ForeColor)
 
@@ -25,17 +25,17 @@ Partial Public Class FormMain
         ClearBitMap(mBmpPerUnitBitmap)
 
         '* Draw Symbol
-        BoxString1 = "Ý" & Choose(cboPerUnitSymbol.SelectedIndex + 1, "õ", "÷") & "Þ" & _
+        RowString = "Ý" & Choose(cboPerUnitSymbol.SelectedIndex + 1, "õ", "÷") & "Þ" & _
          BoxString(IIf(chkStraightPrimaryDia.Checked, "Ø", "") & txtPerUnitPrimary.Text & _
          IIf(chkPerUnitFreeStatePrimary.Checked, "Å", "")) & "è"
         FCFHeight = 0
-        g.DrawString(BoxString1, FCFString, FCFBrush, 0, FCFHeight)
+        g.DrawString(RowString, FCFFont, FCFBrush, 0, FCFHeight)
         ' Assigning the Single width to an Integer rounds to the nearest pixel.
-        FCFWidth = g.MeasureString(BoxString1, FCFString).Width
+        FCFWidth = g.MeasureString(RowString, FCFFont).Width
 
         ' Choose is 1-based, hence the + 1; with no selection (-1) or an index past 2 it returns
         ' Nothing and that piece becomes an empty string.
-        BoxString1 = "ä" & Choose(cboPerUnitSymbol.SelectedIndex + 1, "ö", "ø") & "å" & _
+        RowString = "ä" & Choose(cboPerUnitSymbol.SelectedIndex + 1, "ö", "ø") & "å" & _
          BoxString(IIf(chkStraightPerUnitDia.Checked, "Ø", "") & txtPerUnitPer.Text & _
          "/" & IIf(chkPerUnitSquare.Checked, "Ô", "") & _
          IIf(chkPerUnitDiameter.Checked, "Ø", "") & txtPerUnitUnit.Text & _
@@ -43,17 +43,17 @@ Partial Public Class FormMain
 
         ' Row two starts 18 pixels above the bottom of a measured line; with a line of 98 it is
         ' drawn at 80 and the total height is 80 + 98 = 178.
-        FCFHeight = g.MeasureString(BoxString1, FCFString).Height - 18
-        g.DrawString(BoxString1, FCFString, FCFBrush, 0, FCFHeight)
+        FCFHeight = g.MeasureString(RowString, FCFFont).Height - 18
+        g.DrawString(RowString, FCFFont, FCFBrush, 0, FCFHeight)
 
         ' The image is as wide as the wider row.
-        FCFWidth = IIf(FCFWidth > g.MeasureString(BoxString1, FCFString).Width, _
-           FCFWidth, g.MeasureString(BoxString1, FCFString).Width)
+        FCFWidth = IIf(FCFWidth > g.MeasureString(RowString, FCFFont).Width, _
+           FCFWidth, g.MeasureString(RowString, FCFFont).Width)
 
 
-        FCFHeight = FCFHeight + g.MeasureString(BoxString1, FCFString).Height
+        FCFHeight = FCFHeight + g.MeasureString(RowString, FCFFont).Height
         CopyBitmapToClipboard(picPerUnit, FCFWidth, FCFHeight)
-        FCFString.Dispose()
+        FCFFont.Dispose()
         FCFBrush.Dispose()
         Exit Sub
 ErrHandler:
@@ -294,7 +294,7 @@ ErrHandler:
         Dim WeldTop As Integer
         Dim ImageWidth As Integer
         Dim ImageHeight As Integer
-        Dim WeldLineSpacing As Integer
+        Dim WeldGlyphWidth As Integer
         Dim WeldLeftEnd As Integer
         Dim WeldRightEnd As Integer
 
@@ -313,9 +313,8 @@ ErrHandler:
 
         'Draw Text Symbol
         ImageWidth = g.MeasureString(cboWeld.Text, FinishTextSymbol).Width
-        ' Width of one "ê" glyph, the unit for sizing the repeated runs below, not a vertical
-        ' spacing.
-        WeldLineSpacing = g.MeasureString("ê", FinishTextSymbol).Width
+        ' Width of one "ê" glyph, the unit for sizing the repeated runs below.
+        WeldGlyphWidth = g.MeasureString("ê", FinishTextSymbol).Width
         WeldHeight = g.MeasureString(" ", FinishTextSymbol).Height
         WeldLeft = 30
         If rbtRightUp.Checked Or rbtRightDown.Checked Then  'below
@@ -367,7 +366,7 @@ ErrHandler:
         ' The glyph count is the text width divided by the glyph width, plus one, so the run is
         ' always wider than the longer text; e.g. text 95 wide, glyph 20 wide gives 95 \ 20 + 1 =
         ' 5 glyphs, 100 pixels. Empty text still gives one glyph.
-        WeldingString = New String("ê"c, ImageHeight \ WeldLineSpacing + 1)
+        WeldingString = New String("ê"c, ImageHeight \ WeldGlyphWidth + 1)
 
         WeldingString = WeldingString & Trim(cboWeld.Text) & Trim(cboWeldModTop.Text) & Trim(cboWeldModBot.Text)
         g.DrawString(WeldingString, FinishTextSymbol, WeldBrush, WeldLeft, WeldTop)
@@ -380,7 +379,7 @@ ErrHandler:
         'Center
         WeldRightEnd = WeldLeft
         ImageHeight = Int(Max(g.MeasureString(txtWeldTR.Text, FinishTextComment).Width, g.MeasureString(txtWeldBR.Text, FinishTextComment).Width))
-        WeldingString = New String("ê"c, ImageHeight \ WeldLineSpacing + 1)
+        WeldingString = New String("ê"c, ImageHeight \ WeldGlyphWidth + 1)
 
         g.DrawString(WeldingString, FinishTextSymbol, WeldBrush, WeldLeft, WeldTop)
         WeldLeft = WeldLeft + g.MeasureString(WeldingString, FinishTextSymbol).Width - 24

@@ -13,31 +13,31 @@ Partial Public Class FormMain
     ''' </summary>
     Private Sub CopyBitmapToClipboard(ByRef pic As PictureBox, ByVal picWidth As Integer, ByVal picHeight As Integer)
         pic.Refresh()
-        On Error GoTo err_Renamed
+        On Error GoTo ErrHandler
 
         Dim myBMP As New Bitmap(picWidth, picHeight)
-        Dim oldBMP As Bitmap = Nothing
-        ' Matching by Name ties each box to its cache. A box not listed leaves oldBMP as Nothing,
-        ' so DrawImage raises and the handler reports it.
+        Dim cachedBMP As Bitmap = Nothing
+        ' Matching by Name ties each box to its cache. A box not listed leaves cachedBMP as
+        ' Nothing, so DrawImage raises and the handler reports it.
         Select Case pic.Name
             Case picComp.Name
-                oldBMP = mBmpCompBitmap
+                cachedBMP = mBmpCompBitmap
             Case picJIS.Name
-                oldBMP = mBmpJISBitmap
+                cachedBMP = mBmpJISBitmap
             Case picSurfaceFinish.Name
-                oldBMP = mBmpSFBitmap
+                cachedBMP = mBmpSFBitmap
             Case picPerUnit.Name
-                oldBMP = mBmpPerUnitBitmap
+                cachedBMP = mBmpPerUnitBitmap
             Case picWeld.Name
-                oldBMP = mBmpWeldBitmap
+                cachedBMP = mBmpWeldBitmap
             Case picFeatureControlFrame.Name
-                oldBMP = mBmpFCFBitmap
+                cachedBMP = mBmpFCFBitmap
         End Select
-        Using entireComp As Graphics = Graphics.FromImage(myBMP)
+        Using copyGraphics As Graphics = Graphics.FromImage(myBMP)
             ClearBitMap(myBMP)
             ' The source and destination rectangles are equal, so pixels copy unscaled. A 120 by
             ' 40 call takes only the 120 by 40 corner of a larger cache.
-            entireComp.DrawImage(oldBMP, New Rectangle(0, 0, picWidth, picHeight), New Rectangle(0, 0, picWidth, picHeight), GraphicsUnit.Pixel)
+            copyGraphics.DrawImage(cachedBMP, New Rectangle(0, 0, picWidth, picHeight), New Rectangle(0, 0, picWidth, picHeight), GraphicsUnit.Pixel)
         End Using
 
         pic.Refresh()
@@ -78,7 +78,7 @@ Partial Public Class FormMain
         On Error GoTo 0
         Exit Sub
 
-err_Renamed:
+ErrHandler:
         MsgBox("Error " & Err.Number & " (" & Err.Description & ") in procedure CopyBitmapToClipboard of Form FormMain")
         On Error GoTo 0
 
@@ -93,27 +93,27 @@ err_Renamed:
     End Sub
 
     Private Sub FontTableToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FontTableToolStripMenuItem.Click
-        On Error GoTo err_Renamed
+        On Error GoTo ErrHandler
         ' Opens the PDF in the viewer registered for that file type. A missing file or no viewer
         ' lands in the handler.
         System.Diagnostics.Process.Start(My.Application.Info.DirectoryPath.ToString & ".\" & "FontTable.pdf")
         Exit Sub
-err_Renamed:
+ErrHandler:
         MsgBox("Error " & Err.Number & " (" & Err.Description & ") in procedure FontTableToolStripMenuItem_Click of Form FormMain")
         On Error GoTo 0
     End Sub
 
     Private Sub FontInfoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FontInfoToolStripMenuItem.Click
-        On Error GoTo err_Renamed
+        On Error GoTo ErrHandler
         System.Diagnostics.Process.Start(My.Application.Info.DirectoryPath.ToString & ".\" & "Y15 5M-2009FontInfo.pdf")
         Exit Sub
-err_Renamed:
+ErrHandler:
         MsgBox("Error " & Err.Number & " (" & Err.Description & ") in procedure FontInfoToolStripMenuItem_Click of Form FormMain")
         On Error GoTo 0
     End Sub
 
     Private Sub cboPerUnitSymbol_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboPerUnitSymbol.SelectedIndexChanged
-        On Error GoTo err_Renamed
+        On Error GoTo ErrHandler
 
         ' Like is a pattern match, so any item ending in FLATNESS counts. Flatness offers a
         ' diameter or square unit area. Other symbols offer the straightness diameter options
@@ -137,7 +137,7 @@ err_Renamed:
 
         Exit Sub
 
-err_Renamed:
+ErrHandler:
         MsgBox("Error " & Err.Number & " (" & Err.Description & ") in procedure cboPerUnitSymbol_SelectedIndexChanged of Form FormMain")
         On Error GoTo 0
 
@@ -204,7 +204,7 @@ err_Renamed:
         Next
     End Sub
 
-    Private Sub ChkDynamic2_CheckedChanged(ByVal sender As System.Windows.Forms.CheckBox, ByVal e As System.EventArgs) Handles chkDynamic0.CheckedChanged, chkDynamic1.CheckedChanged, chkDynamic2.CheckedChanged
+    Private Sub ChkDynamic_CheckedChanged(ByVal sender As System.Windows.Forms.CheckBox, ByVal e As System.EventArgs) Handles chkDynamic0.CheckedChanged, chkDynamic1.CheckedChanged, chkDynamic2.CheckedChanged
         Select Case sender.Name
             ' Tag holds the glyph for the row whose box changed, or an empty string when
             ' unchecked. chkDynamicN maps to txtCompN.

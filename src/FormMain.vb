@@ -45,7 +45,7 @@ Partial Public Class FormMain
     Private mgFCFBitmap As Graphics
     Private mKeySent As Boolean
     'Set once the off-screen bitmaps have been created
-    Private _stateFlag As Boolean
+    Private mBitmapsCreated As Boolean
     ''' <summary>
     ''' A message sent to this handle goes to every top-level window on the desktop. SendMessage
     ''' waits until each window has handled it, so a window that has stopped responding can stall

@@ -22,7 +22,7 @@ Partial Public Class FormMain
         Dim gGraphicsObject As Graphics = mgCompBitmap
         Dim mFont As New Font("Y14.5-2018", 36, FontStyle.Regular)
         Dim fColorBrush As New SolidBrush(txtFeatureControlFrame.ForeColor)
-        Dim lTolWidth As Long
+        Dim lWidestIDX As Long
         Dim sDiameter As String
 
         sDiameter = ""
@@ -34,7 +34,7 @@ Partial Public Class FormMain
             If Not CtlObj.Text = "" Then
                 ' Keeps the control index of the widest tolerance text so far. It starts at 0, so
                 ' txtComp0 is the first width compared against.
-                lTolWidth = IIf(gGraphicsObject.MeasureString(getControlFromName(tpgComposite, "txtComp" & lIDX).Text, mFont).Width > gGraphicsObject.MeasureString(getControlFromName(tpgComposite, "txtComp" & lTolWidth).Text, mFont).Width, lIDX, lTolWidth)
+                lWidestIDX = IIf(gGraphicsObject.MeasureString(getControlFromName(tpgComposite, "txtComp" & lIDX).Text, mFont).Width > gGraphicsObject.MeasureString(getControlFromName(tpgComposite, "txtComp" & lWidestIDX).Text, mFont).Width, lIDX, lWidestIDX)
                 lTolCnt += 1
 
                 CtlObj = getControlFromName(tpgComposite, "txtComp" & lIDX)
@@ -75,7 +75,7 @@ Partial Public Class FormMain
                 ' Any empty combo text here makes Substring(0, 1) throw, which jumps to ProcError.
                 ' Rows without their own diameter box get sDiameter, so every row has a prefix
                 ' once any row does.
-                sFrame = If(DirectCast(getControlFromName(tpgComposite, "chkComp" & lIDX), CheckBox).Checked, "Ø", sDiameter) & TolPad(getControlFromName(tpgComposite, "txtComp" & lIDX).Text & getControlFromName(tpgComposite, "txtComp" & lIDX).Tag, getControlFromName(tpgComposite, "txtComp" & lTolWidth).Text) & Trim(getControlFromName(tpgComposite, "cboComp" & lIDX).Text.Substring(0, 1) & "|")
+                sFrame = If(DirectCast(getControlFromName(tpgComposite, "chkComp" & lIDX), CheckBox).Checked, "Ø", sDiameter) & TolPad(getControlFromName(tpgComposite, "txtComp" & lIDX).Text & getControlFromName(tpgComposite, "txtComp" & lIDX).Tag, getControlFromName(tpgComposite, "txtComp" & lWidestIDX).Text) & Trim(getControlFromName(tpgComposite, "cboComp" & lIDX).Text.Substring(0, 1) & "|")
 
                 ' The row's control index, not its place among the filled rows, sets how many
                 ' datum references it gets. Row 3 gets three, row 2 two, row 1 one, and row 0
@@ -101,7 +101,7 @@ Partial Public Class FormMain
                     ' This row is built from txtComp0 directly and ignores sFrame.
                     Case 0
                         'add space for symbol
-                        aFrame(lFrameCnt) = IIf(DirectCast(getControlFromName(tpgComposite, "chkComp" & lIDX), CheckBox).Checked, "Ø", sDiameter) & TolPad(txtComp0.Text & txtComp0.Tag, getControlFromName(tpgComposite, "txtComp" & lTolWidth).Text) & Trim(cboComp0.Text.Substring(0, 1)) & "è"
+                        aFrame(lFrameCnt) = IIf(DirectCast(getControlFromName(tpgComposite, "chkComp" & lIDX), CheckBox).Checked, "Ø", sDiameter) & TolPad(txtComp0.Text & txtComp0.Tag, getControlFromName(tpgComposite, "txtComp" & lWidestIDX).Text) & Trim(cboComp0.Text.Substring(0, 1)) & "è"
                         aFrame(lFrameCnt) = BoxString(aFrame(lFrameCnt))
                     Case Else
                         Exit Select
@@ -201,7 +201,7 @@ ProcError:
     ''' on picComp's graphics.
     ''' </summary>
     Private Function TolPad(ByVal PadTxt As String, ByVal LikeTxt As String) As String
-        Dim HexSize As Long
+        Dim DigitSize As Long
         Dim PeriodSize As Long
         Dim CaretSize As Long
         Dim DiffSize As Long
@@ -219,7 +219,7 @@ ProcError:
         ' widest row itself.
         If PadSize >= LikeSize Then Return PadTxt
 
-        HexSize = gGraphicsObject.MeasureString("0", mFont).Width
+        DigitSize = gGraphicsObject.MeasureString("0", mFont).Width
         PeriodSize = gGraphicsObject.MeasureString(".", mFont).Width
         CaretSize = gGraphicsObject.MeasureString("ì", mFont).Width
 
@@ -233,25 +233,25 @@ ProcError:
         Select Case DiffSize
             Case PeriodSize
                 Return PadTxt & "í"
-            Case HexSize + PeriodSize
+            Case DigitSize + PeriodSize
                 Return PadTxt & "ëí"
-            Case 2 * HexSize + PeriodSize
+            Case 2 * DigitSize + PeriodSize
                 Return PadTxt & "ëëí"
-            Case 3 * HexSize + PeriodSize
+            Case 3 * DigitSize + PeriodSize
                 Return PadTxt & "ëëëí"
-            Case 4 * HexSize + PeriodSize
+            Case 4 * DigitSize + PeriodSize
                 Return PadTxt & "ëëëëí"
-            Case HexSize
+            Case DigitSize
                 Return PadTxt & "ë"
-            Case 2 * HexSize
+            Case 2 * DigitSize
                 Return PadTxt & "ëë"
-            Case 3 * HexSize
+            Case 3 * DigitSize
                 Return PadTxt & "ëëë"
-            Case 4 * HexSize
+            Case 4 * DigitSize
                 Return PadTxt & "ëëëë"
             Case CaretSize
                 Return PadTxt & "ì"
-            Case HexSize + CaretSize
+            Case DigitSize + CaretSize
                 Return PadTxt & "ëì"
             Case Else
                 Return PadTxt
