@@ -9,9 +9,9 @@ Public Class FormAbout
         ' CR LF pairs break the lines; the label is fixed at 429 by 65, so extra lines get
         ' clipped.
         lblDescription.Text = _
-            System.Windows.Forms.Application.ProductName & " " & System.Windows.Forms.Application.ProductVersion & " " & "Feature Control Frame Generator" & (ChrW(13)) & (ChrW(10)) & _
-            "Created by: Alex Morgan" & (ChrW(13)) & (ChrW(10)) & _
-            "CopyRight© 2012 - 2015 - Public Domain: Reproduction and distribution of this program and " & (ChrW(13)) & (ChrW(10)) & _
+            System.Windows.Forms.Application.ProductName & " " & System.Windows.Forms.Application.ProductVersion & " " & "Feature Control Frame Generator" & vbCrLf & _
+            "Created by: Alex Morgan" & vbCrLf & _
+            "CopyRight© 2012 - 2015 - Public Domain: Reproduction and distribution of this program and " & vbCrLf & _
             "the included fonts, is encouraged."
 
         If LinkLabel.Links.Count = 0 Then

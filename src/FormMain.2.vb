@@ -16,7 +16,7 @@ Partial Public Class FormMain
             ' The broadcast tells running windows that the system font list changed after the
             ' registration above.
             Call SendMessage(HWND_BROADCAST, WM_FONTCHANGE, 0, 0)
-            pfc.AddFontFile(Path.Combine(Path.GetDirectoryName(FontPath), Path.GetFileName(FontPath)))
+            pfc.AddFontFile(FontPath)
             ' Loading the same file into a private collection checks that the family inside it
             ' really carries the expected name; the collection holds every font loaded so far.
             If Not Array.Exists(pfc.Families, Function(family) family.Name = FontName) Then
@@ -83,9 +83,7 @@ PROC_ERR:
     End Sub
 
     Private Sub ClearPictureBox(ByRef PicBox As PictureBox)
-        Dim g As Graphics = PicBox.CreateGraphics
         Dim bx As New Bitmap(PicBox.Width, PicBox.Height)
-        Dim b As New SolidBrush(Color.Black)
         Dim oldImage As Image = PicBox.Image
         PicBox.Image = Nothing
         oldImage?.Dispose()
@@ -93,8 +91,6 @@ PROC_ERR:
             gb.FillRectangle(Brushes.White, New Rectangle(0, 0, PicBox.Width, PicBox.Height))
         End Using
         PicBox.Image = bx
-        b.Dispose()
-        g.Dispose()
     End Sub
 
     Private Sub FormMain_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -504,7 +500,7 @@ PROC_ERR:
 
     Private Sub TabControlMain_SelectedIndexChanged(sender As Object, e As EventArgs) Handles TabControlMain.SelectedIndexChanged
         ' Only the first two tabs (indexes 0 and 1) show the frame text box and copy options.
-        Dim isFCFAvailable As Boolean = IIf(TabControlMain.SelectedIndex <= 1, True, False)
+        Dim isFCFAvailable As Boolean = TabControlMain.SelectedIndex <= 1
         rbtCopyBitmap.Visible = isFCFAvailable
         rbtCopyCharacters.Visible = isFCFAvailable
         lblFeatureControlFrame.Visible = isFCFAvailable

@@ -42,10 +42,6 @@ Partial Public Class FormMain
 
         pic.Refresh()
 
-        Dim iData As IDataObject = Clipboard.GetDataObject()
-        ' Mono returns no data object for an empty clipboard.
-        Dim iFormats() As String = iData?.GetFormats
-
         ' The clipboard is emptied first so only the new image remains on it.
         Clipboard.Clear()
         If CopyAsPngToolStripMenuItem.Checked Then
@@ -96,7 +92,7 @@ ErrHandler:
         On Error GoTo ErrHandler
         ' Opens the PDF in the viewer registered for that file type. A missing file or no viewer
         ' lands in the handler.
-        System.Diagnostics.Process.Start(My.Application.Info.DirectoryPath.ToString & ".\" & "FontTable.pdf")
+        System.Diagnostics.Process.Start(My.Application.Info.DirectoryPath & ".\" & "FontTable.pdf")
         Exit Sub
 ErrHandler:
         MsgBox("Error " & Err.Number & " (" & Err.Description & ") in procedure FontTableToolStripMenuItem_Click of Form FormMain")
@@ -105,7 +101,7 @@ ErrHandler:
 
     Private Sub FontInfoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FontInfoToolStripMenuItem.Click
         On Error GoTo ErrHandler
-        System.Diagnostics.Process.Start(My.Application.Info.DirectoryPath.ToString & ".\" & "Y15 5M-2009FontInfo.pdf")
+        System.Diagnostics.Process.Start(My.Application.Info.DirectoryPath & ".\" & "Y15 5M-2009FontInfo.pdf")
         Exit Sub
 ErrHandler:
         MsgBox("Error " & Err.Number & " (" & Err.Description & ") in procedure FontInfoToolStripMenuItem_Click of Form FormMain")

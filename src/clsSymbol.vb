@@ -23,17 +23,16 @@ Public Class clsSymbol
 
     'PDF Page 109
     '*** Allow Free State
-    Function AllowFreeState() As String
+    Function AllowFreeState() As Boolean
 
-        ' The Boolean result is returned as the text "True" or "False". It is True only for
-        ' circularity, cylindricity, flatness and straightness, the names where DatumRequired is
-        ' False.
+        ' True only for circularity, cylindricity, flatness and straightness, the names where
+        ' DatumRequired is False.
         AllowFreeState = Not DatumRequired() 'Allowed on all but (flatness, circularity, cylindricity, and straightness)
 
     End Function
 
     '*** Allow Projection
-    Function AllowProjection() As String
+    Function AllowProjection() As Boolean
 
         ' Matches the same two names as AllowTangentPlane.
         Select Case Name()
@@ -50,7 +49,7 @@ Public Class clsSymbol
     End Function
 
     '*** Allow tangent plane
-    Function AllowTangentPlane() As String
+    Function AllowTangentPlane() As Boolean
 
         Select Case Name()
 
@@ -66,7 +65,7 @@ Public Class clsSymbol
     End Function
 
     '*** allow diametric zone
-    Function AllowDiametric() As String
+    Function AllowDiametric() As Boolean
 
         Select Case mName
             Case "ANGULARITY", "PARALLELISM", "PERPENDICULARITY", "POSITION", "STRAIGHTNESS"
@@ -80,7 +79,7 @@ Public Class clsSymbol
     End Function
 
     '*** line or surface profile
-    Function IsProfile() As String 'line or surface
+    Function IsProfile() As Boolean 'line or surface
 
         Select Case mName
             Case "PROFILE OF A LINE", "PROFILE OF A SURFACE"

@@ -5,7 +5,6 @@ Module modStandard
         Dim I As Long
         Dim ST As String
 
-        Dim FR As New System.Drawing.Font("Y14.5-2009", 20)
         Dim B As Bitmap
         B = New Bitmap(100, 100)
         Dim fmNormal = New System.Drawing.Font("Y14.5-2009", 24, Drawing.FontStyle.Bold)
@@ -20,7 +19,6 @@ Module modStandard
             grBitmap.Dispose()
             B.Dispose()
             fmNormal.Dispose()
-            FR.Dispose()
             Exit Function
         End If
         ' References use the same bold 24-point font as the characters measured below.
@@ -55,7 +53,6 @@ Module modStandard
         grBitmap.Dispose()
         B.Dispose()
         fmNormal.Dispose()
-        FR.Dispose()
 
         SFBoxString = ST
     End Function
