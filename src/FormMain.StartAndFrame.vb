@@ -87,9 +87,7 @@ PROC_ERR:
         Dim oldImage As Image = PicBox.Image
         PicBox.Image = Nothing
         oldImage?.Dispose()
-        Using gb = Graphics.FromImage(bx)
-            gb.FillRectangle(Brushes.White, New Rectangle(0, 0, PicBox.Width, PicBox.Height))
-        End Using
+        ClearBitMap(bx)
         PicBox.Image = bx
     End Sub
 
